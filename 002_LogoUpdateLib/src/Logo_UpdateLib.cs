@@ -96,4 +96,36 @@ namespace Logo_UpdateLib
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         void AboutBox();
     }
+
+    /// <summary>
+    /// The control's event interface, whose connection point the event provider asks for; no
+    /// event of the control is used.
+    /// </summary>
+    [ComImport]
+    [Guid("B7D8DBEA-D0A3-4E3A-AD05-E22CCDF46E9D")]
+    [TypeLibType(4096)]
+    [InterfaceType(2)]
+    public interface _DLogo_UpdateEvents
+    {
+    }
+
+    /// <summary>
+    /// The managed side of the control's events, provided by _DLogo_UpdateEvents_EventProvider.
+    /// </summary>
+    [ComEventInterface(typeof(_DLogo_UpdateEvents), typeof(_DLogo_UpdateEvents_EventProvider))]
+    [TypeLibType(16)]
+    [ComVisible(false)]
+    public interface _DLogo_UpdateEvents_Event
+    {
+    }
+
+    /// <summary>
+    /// The coclass interface through which the control is created as Logo_UpdateClass.
+    /// </summary>
+    [ComImport]
+    [Guid("83283A55-F527-4D79-A537-FFB6FCEE4162")]
+    [CoClass(typeof(Logo_UpdateClass))]
+    public interface Logo_Update : _DLogo_Update, _DLogo_UpdateEvents_Event
+    {
+    }
 }
