@@ -481,7 +481,7 @@ Partial Public Class DirectCommForm
         Me.Panel1.BackColor = System.Drawing.Color.LightGray
         Me.Panel1.BackgroundImage = CType(resources.GetObject("Panel1.BackgroundImage"), System.Drawing.Image)
         Me.Panel1.Controls.Add(Me.lmodelo)
-        Me.Panel1.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel2)
         Me.Panel1.Controls.Add(Me.Labelhelp)
         Me.Panel1.Controls.Add(Me.Button6)
         Me.Panel1.Controls.Add(Me.l_version)

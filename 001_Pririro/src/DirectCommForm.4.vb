@@ -185,7 +185,7 @@ Partial Public Class DirectCommForm
         _rif.Text = Trim(_rif.Text)
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Validacion.CheckedChanged
         If Validacion.Checked Then
             Panel1.Enabled = False
             Panel2.Visible = True
@@ -354,6 +354,70 @@ Partial Public Class DirectCommForm
         Next i
         Return sBuilder.ToString
     End Function
+    ''' <summary>
+    ''' Programs the form's data into the printer, stopping at the first command that the printer
+    ''' refuses, and shows what was programmed once at the end.
+    ''' </summary>
+    Private Sub serializar()
+        Dim cc As Object
+        Dim valor As String
+        retorno = Pririro_FI_ProgramaRIF(Trim(_rif.Text), clave.Text)
+        If Analisa_Retorno_PrinterFiscal() = 0 Then Exit Sub
+        mensaje_comando = "RIF: " & Trim(_rif.Text) & Chr(13)
+
+        ' One line a text box, each followed by Chr(10), as get_cliche splits them.
+        cliche = ""
+        For Each cc In New Control() {Field1Box, Field2Box, Field3Box, Field4Box, Field5Box, Field6Box, Field7Box, Field8Box, Field9Box, Field10Box, Field11Box}
+            cliche = cliche & cc.Text & Chr(10)
+        Next
+        retorno = Pririro_FI_ProgramaClichePropietario(cliche)
+        If Analisa_Retorno_PrinterFiscal() = 0 Then Exit Sub
+        mensaje_comando = mensaje_comando & "Encabezado" & Chr(13)
+
+        For Each cc In New Control() {tasa1, tasa2, tasa3}
+            If Trim(cc.Text) <> "" Then
+                retorno = Pririro_FI_ProgramaAlicuota(Trim(cc.Text), 0)
+                If Analisa_Retorno_PrinterFiscal() = 0 Then Exit Sub
+                mensaje_comando = mensaje_comando & "Tasa: " & Trim(cc.Text) & Chr(13)
+            End If
+        Next
+
+        ' A check box or option gives "1" when checked; parcial is the other choice of total.
+        For Each cc In New Control() {Incluido, tienda, CashRegisterBox, horaz, separa, ventaunalinea, total, CheckHora, bitmap, Alinear, CierreZ}
+            If TypeOf cc Is TextBox Then
+                valor = Trim(cc.Text)
+            Else
+                valor = IIf(cc.Checked, "1", "0")
+            End If
+            retorno = Pririro_FI_ProgramaParametro(cc.Name, valor)
+            If Analisa_Retorno_PrinterFiscal() = 0 Then Exit Sub
+            mensaje_comando = mensaje_comando & cc.Name & ": " & valor & Chr(13)
+        Next
+
+        ' The stamp goes as 18 column bytes in hex, the top cell being the high bit.
+        If Validacion.Checked Then
+            valor = ""
+            For fil As Integer = 1 To 18
+                Dim columna As Integer = 0
+                For col As Integer = 1 To 8
+                    If bit(fil, col).BackColor.Name = Color.Black.Name Then
+                        columna = columna Or (128 >> (col - 1))
+                    End If
+                Next
+                valor = valor & Hex(columna).PadLeft(2, "0"c)
+            Next
+            retorno = Pririro_FI_ProgramaParametro("Validacion", valor)
+            If Analisa_Retorno_PrinterFiscal() = 0 Then Exit Sub
+            mensaje_comando = mensaje_comando & "Validacion: " & valor & Chr(13)
+        End If
+
+        MsgBox("Impresora fiscalizada:" & Chr(13) & mensaje_comando, MsgBoxStyle.Information, "Fiscalización")
+    End Sub
+
+    Private Sub salir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles salir.Click
+        Close()
+    End Sub
+
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         get_cliche()
     End Sub

@@ -22,6 +22,7 @@ Partial Class DirectCommForm
 
     Public Sub New()
         InitializeComponent()
+        crear_cuadro()
     End Sub
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
