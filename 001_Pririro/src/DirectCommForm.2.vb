@@ -547,7 +547,7 @@ Partial Public Class DirectCommForm
         Me.lmodelo.ScrollBars = CType(resources.GetObject("lmodelo.ScrollBars"), System.Windows.Forms.ScrollBars)
         Me.lmodelo.Size = CType(resources.GetObject("lmodelo.Size"), System.Drawing.Size)
         Me.lmodelo.TabIndex = CType(resources.GetObject("lmodelo.TabIndex"), Integer)
-        Me.lmodelo.Tag = ""
+        Me.lmodelo.Tag = -1
         Me.lmodelo.Text = resources.GetString("lmodelo.Text")
         Me.lmodelo.TextAlign = CType(resources.GetObject("lmodelo.TextAlign"), System.Windows.Forms.HorizontalAlignment)
         Me.lmodelo.Visible = CType(resources.GetObject("lmodelo.Visible"), Boolean)
