@@ -96,7 +96,7 @@ Public Class TestWindowTests
         Assert.Contains("000000", Dialogs.Last)
         t.Button1.PerformClick()
         t.Button13.PerformClick()
-        Assert.Contains(Format(Now, "ddMMyy"), Dialogs.Last)
+        Assert.Contains("es: " & Format(Now, "ddMMyy") & " ", Dialogs.Last)
         Assert.EndsWith(Format(Now, "ddMMyy"), Dialogs.Last)
     End Sub
 
