@@ -153,6 +153,15 @@ static long date_key(const char *ddmmyy) /* yymmdd, for comparing dates */
     return y * 10000L + m * 100 + d;
 }
 
+/* Whether the rate is among the programmed ones, kept as "16,00;8,00;". */
+static int rate_programmed(const char *tasa)
+{
+    char list[600], t[64];
+    snprintf(t, sizeof t, ";%s;", tasa);
+    snprintf(list, sizeof list, ";%s", get("tasas"));
+    return strstr(list, t) != NULL;
+}
+
 int Pririro_FI_VerificaImpresoraPrendida(void)
 {
     return load() ? done(ACK, 0, 0) : 0;
@@ -254,13 +263,11 @@ int Pririro_FI_ProgramaParametro(const char *nombre, const char *valor)
 
 int Pririro_FI_ProgramaAlicuota(const char *tasa, int tipo)
 {
-    char list[600], t[64];
+    char list[600];
     (void)tipo;
     if (!load())
         return 0;
-    snprintf(t, sizeof t, ";%s;", tasa);
-    snprintf(list, sizeof list, ";%s", get("tasas"));
-    if (!strstr(list, t)) {
+    if (!rate_programmed(tasa)) {
         snprintf(list, sizeof list, "%s%s;", get("tasas"), tasa);
         set("tasas", list);
     }
@@ -309,16 +316,14 @@ int Pririro_FI_VendeItem(const char *codigo, const char *descripcion, const char
                          const char *tipoCantidad, const char *cantidad, int decimales,
                          const char *valor, const char *tipoDescuento, const char *descuento)
 {
-    char t[64], list[600], q[32];
+    char q[32];
     long unit = atol(valor) * 100, total;
     (void)tipoCantidad, (void)tipoDescuento, (void)descuento;
     if (!load())
         return 0;
     if (!num("abierto"))
         return done(ACK, 0, 1);
-    snprintf(t, sizeof t, ";%s;", alicuota);
-    snprintf(list, sizeof list, ";%s", get("tasas"));
-    if (strcmp(alicuota, "II") && !strstr(list, t))
+    if (strcmp(alicuota, "II") && !rate_programmed(alicuota))
         return done(ACK, 0, 16); /* the rate is not programmed */
     for (int i = 0; i < decimales; i++)
         unit /= 10;
