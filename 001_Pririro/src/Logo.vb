@@ -57,12 +57,15 @@ Public Class Logo
             '
             sLinea = ar.ReadLine
             ' Guards the 6-character Substring. Only the first line starting with PUERTA, in any
-            ' case, is used; "Puerta=COM2" gives "COM2".
+            ' case, is used; "Puerta=COM2" gives "COM2", "PUERTA=COM10" gives "COM10", and a line
+            ' with no COM leaves the port as it is.
             If Len(sLinea) > 6 Then
                 If sLinea.Substring(0, 6).ToUpper = "PUERTA" Then
                     c = sLinea.ToUpper.LastIndexOf("COM")
-                    tbuf = sLinea.Substring(c, 4)
-                    AxLogo.PortName = tbuf
+                    If c > -1 Then
+                        tbuf = sLinea.Substring(c).Trim
+                        AxLogo.PortName = tbuf
+                    End If
                     Exit Do
                 End If
             End If

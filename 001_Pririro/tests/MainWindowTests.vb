@@ -186,6 +186,12 @@ Public Class MainWindowTests
         l.Close()
         Assert.True(f.Enabled)
         Assert.Equal("", f.Field1Box.Text)
+        File.WriteAllText(Path.Combine(Folder, "bemafi32.ini"), "PUERTA=USB")
+        Environment.SetEnvironmentVariable("PRIRIRO_SYSTEM_DIR", Folder)
+        f.Button6.PerformClick()
+        l = Application.OpenForms.OfType(Of Logo)().Single()
+        Assert.True(l.Visible)
+        Assert.Null(l.AxLogo.PortName)
     End Sub
 
     <Fact>
