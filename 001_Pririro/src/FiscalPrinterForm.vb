@@ -129,7 +129,9 @@ Public Class FiscalPrinterForm
             Pririro_FI_LecturaMemoriaFiscalReduccion("0001", "0001")
             Analisa_Retorno_PrinterFiscal()
         Else
-            If Me.fin.Text < Me.inicio.Text Then
+            ' The end is compared with the start as a date or as a number, as the mode reads them.
+            If (RadioButton1.Checked AndAlso IsDate(Me.inicio.Text) AndAlso IsDate(Me.fin.Text) AndAlso CDate(Me.fin.Text) < CDate(Me.inicio.Text)) _
+                OrElse (RadioButton2.Checked AndAlso IsNumeric(Me.inicio.Text) AndAlso IsNumeric(Me.fin.Text) AndAlso Int(Me.fin.Text) < Int(Me.inicio.Text)) Then
                 MsgBox("El final debe ser mayor al inicio...", 48, "Atención...")
                 Exit Sub
             Else
@@ -187,9 +189,9 @@ Public Class FiscalPrinterForm
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim tasa As String
-        ' Keeps asking until the entry is above zero and contains a comma, as in 16,00. An
-        ' empty entry leaves without programming a rate.
-        Do While CDbl(tasa) <= 0 Or InStr(tasa, ",") = 0
+        ' Keeps asking until the entry is a number above zero and contains a comma, as in 16,00.
+        ' An empty entry leaves without programming a rate.
+        Do While Not IsNumeric(tasa) OrElse CDbl(tasa) <= 0 Or InStr(tasa, ",") = 0
             tasa = InputBox("Introduzca el monto de la tasa (##,##) a programar:", "Programar tasa")
             If tasa = "" Then
                 Exit Sub
@@ -302,7 +304,7 @@ Public Class FiscalPrinterForm
         Cad = ""
 
         For Contador = 1 To Len(texto)
-            temp = Mid(texto, 1, InStr(texto, " "))
+            temp = Mid(texto, 1, InStr(texto & " ", " "))
             Cad = Cad + Chr(Val(Trim(temp)))
             If InStr(texto, " ") > 0 Then
                 texto = Mid(texto, InStr(texto, " ") + 1)

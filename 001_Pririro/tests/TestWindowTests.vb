@@ -65,6 +65,10 @@ Public Class TestWindowTests
         t.fin.Text = "2026-02-28"
         t.Button6.PerformClick()
         Assert.Contains("Z 0002", Tape)
+        t.inicio.Text = "2026-2-1"
+        t.fin.Text = "2026-10-1"
+        t.Button6.PerformClick()
+        Assert.Empty(Dialogs)
         t.inicio.Text = "x"
         t.fin.Text = "y"
         t.Button6.PerformClick()
@@ -84,6 +88,11 @@ Public Class TestWindowTests
         t.Button6.PerformClick()
         Assert.Contains("Z 0002", Tape)
         Assert.DoesNotContain("Z 0001", Tape)
+        File.Delete(Path.Combine(Folder, "tape.txt"))
+        t.inicio.Text = "2"
+        t.fin.Text = "10"
+        t.Button6.PerformClick()
+        Assert.Contains("Z 0002", Tape)
         t.fin.Text = "20000"
         t.Button6.PerformClick()
         Assert.Contains("no reconoció", Dialogs.Last)
@@ -117,9 +126,9 @@ Public Class TestWindowTests
     Sub HiddenRate_AsksUntilItHasAComma()
         Dim t = OpenTests()
         t.Button9.Visible = True
-        Answer("16", "16,00")
+        Answer("16", "abc", "16,00")
         t.Button9.PerformClick()
-        Assert.Equal(2, Dialogs.Count)
+        Assert.Equal(3, Dialogs.Count)
         Assert.Equal("16,00;", Value("tasas"))
         Answer("")
         t.Button9.PerformClick()
