@@ -18,7 +18,7 @@ Partial Class DirectCommForm
     Private matricial() As Object
     Private intervencion() As Object
 
-    Private Declare Function GetSystemDirectoryA Lib "kernel32" (ByVal lpBuffer As String, ByVal uSize As Long) As Long
+    Private Declare Function GetSystemDirectoryA Lib "kernel32" (ByVal lpBuffer As String, ByVal uSize As Integer) As Integer
 
     Public Sub New()
         InitializeComponent()
