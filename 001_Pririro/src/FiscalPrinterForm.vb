@@ -92,10 +92,9 @@ Public Class FiscalPrinterForm
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim pregunta As Object
         'Reporte Z
-        pregunta = MsgBox("Este comando pasará los movimientos del día a la memoria fiscal" & Chr(13) & "Está seguro de ejecutar este comando?", 4, "Atención...")
-        ' Style 4 shows Yes and No buttons, and 6 is the Yes result. Only Yes moves the day's
-        ' movements to fiscal memory.
-        If pregunta = 6 Then
+        pregunta = MsgBox("Este comando pasará los movimientos del día a la memoria fiscal" & Chr(13) & "Está seguro de ejecutar este comando?", MsgBoxStyle.YesNo, "Atención...")
+        ' Only Yes moves the day's movements to fiscal memory.
+        If pregunta = MsgBoxResult.Yes Then
             retorno = Pririro_FI_ReduccionZ("", "")
             Analisa_Retorno_PrinterFiscal()
         End If
@@ -103,9 +102,9 @@ Public Class FiscalPrinterForm
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim pregunta As Object
-        pregunta = MsgBox("Este comando borrará toda la información de la memoria de trabajo la cual incluye entre otras cosas: " & Chr(13) & "  Transacciones" & Chr(13) & "  Programación de Tasas" & Chr(13) & "Está seguro de ejecutar este comando?", 4, "Atención...")
+        pregunta = MsgBox("Este comando borrará toda la información de la memoria de trabajo la cual incluye entre otras cosas: " & Chr(13) & "  Transacciones" & Chr(13) & "  Programación de Tasas" & Chr(13) & "Está seguro de ejecutar este comando?", MsgBoxStyle.YesNo, "Atención...")
         ' Only a Yes answer clears the working memory.
-        If pregunta = 6 Then
+        If pregunta = MsgBoxResult.Yes Then
             cmos()
         End If
 
@@ -132,7 +131,7 @@ Public Class FiscalPrinterForm
             ' The end is compared with the start as a date or as a number, as the mode reads them.
             If (RadioButton1.Checked AndAlso IsDate(Me.inicio.Text) AndAlso IsDate(Me.fin.Text) AndAlso CDate(Me.fin.Text) < CDate(Me.inicio.Text)) _
                 OrElse (RadioButton2.Checked AndAlso IsNumeric(Me.inicio.Text) AndAlso IsNumeric(Me.fin.Text) AndAlso Int(Me.fin.Text) < Int(Me.inicio.Text)) Then
-                MsgBox("El final debe ser mayor al inicio...", 48, "Atención...")
+                MsgBox("El final debe ser mayor al inicio...", MsgBoxStyle.Exclamation, "Atención...")
                 Exit Sub
             Else
                 If RadioButton1.Checked Then
@@ -145,7 +144,7 @@ Public Class FiscalPrinterForm
                         Pririro_FI_LecturaMemoriaFiscalFecha(startx, endx)
                         Analisa_Retorno_PrinterFiscal()
                     Else
-                        MsgBox("Los parámetros deben ser fechas válidas...", 48, "Atención...")
+                        MsgBox("Los parámetros deben ser fechas válidas...", MsgBoxStyle.Exclamation, "Atención...")
                         Exit Sub
                     End If
                 End If
@@ -159,7 +158,7 @@ Public Class FiscalPrinterForm
                         Pririro_FI_LecturaMemoriaFiscalReduccion(startx, endx)
                         Analisa_Retorno_PrinterFiscal()
                     Else
-                        MsgBox("Los parámetros deben ser valores numéricos válidos...", 48, "Atención...")
+                        MsgBox("Los parámetros deben ser valores numéricos válidos...", MsgBoxStyle.Exclamation, "Atención...")
                         Exit Sub
                     End If
                 Else
