@@ -4,7 +4,7 @@ Partial Public Class DirectCommForm
     Inherits System.Windows.Forms.Form
 
     'Impresora
-    Private Sub Button2_Click_2(ByVal sender As Object, ByVal e As System.EventArgs) Handles TestButton.Click
+    Private Sub TestButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TestButton.Click
         ' form1 must point here before the next window opens, since that window reaches back
         ' through it.
         form1 = Me
@@ -232,12 +232,12 @@ Partial Public Class DirectCommForm
         serial = Space(20)
         Pririro_FI_NumeroSerieMFD(serial)
         If InStr(serial, "1F") > 0 Then
-            Dim mmodelo As String = Space(15)
-            Dim mmarca As String = Space(20)
+            Dim mmarca As String = Space(15)
+            Dim mmodelo As String = Space(20)
             Dim mtipo As String = Space(7)
-            retorno = Pririro_FI_MarcaModeloTipoImpresoraMFD(mmodelo, mmarca, mtipo)
+            retorno = Pririro_FI_MarcaModeloTipoImpresoraMFD(mmarca, mmodelo, mtipo)
             lmodelo.Tag = 1
-            lmodelo.Text = mmarca
+            lmodelo.Text = mmodelo
             clave.MaxLength = 20
             Field9Box.Enabled = True
             Field10Box.Enabled = True
@@ -314,7 +314,7 @@ Partial Public Class DirectCommForm
         ' for text boxes d1 to d11.
         Cliche = Space(558)
         Pririro_FI_ClichePropietario(Cliche)
-        mensaje = Cliche.ToString
+        mensaje = Cliche
         For cont = 1 To 11
             For Each cc In pp.Controls
                 If cc.Name = "d" & cont Then
