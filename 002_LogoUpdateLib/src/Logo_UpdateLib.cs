@@ -5,8 +5,6 @@ using System.Runtime.InteropServices.ComTypes;
 
 namespace Logo_UpdateLib
 {
-    using System.Runtime.InteropServices;
-
     [ClassInterface(ClassInterfaceType.None)]
     public sealed class _DLogo_UpdateEvents_SinkHelper : _DLogo_UpdateEvents
     {
@@ -33,27 +31,11 @@ namespace Logo_UpdateLib
         private void Init()
         {
             UCOMIConnectionPoint pCP = null;
-            System.Guid tmp = new System.Guid(new byte[] {
-                        234,
-                        219,
-                        216,
-                        183,
-                        163,
-                        208,
-                        58,
-                        78,
-                        173,
-                        5,
-                        226,
-                        44,
-                        205,
-                        244,
-                        110,
-                        157});
+            System.Guid iid = typeof(_DLogo_UpdateEvents).GUID;
             // Asks the control for the connection point of the event interface with this IID; pCP
             // is filled by the container.
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out pCP);
-            this.m_ConnectionPoint = ((UCOMIConnectionPoint)(pCP));
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref iid, out pCP);
+            this.m_ConnectionPoint = pCP;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
@@ -73,7 +55,7 @@ namespace Logo_UpdateLib
     [ComImport]
     [Guid("C7C5271A-6BF8-48B6-827D-E77C502A9281")]
     [ComSourceInterfaces("Logo_UpdateLib._DLogo_UpdateEvents\0\0")]
-    [TypeLibType(34)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FControl)]
     [ClassInterface(ClassInterfaceType.None)]
     public class Logo_UpdateClass : _DLogo_Update, Logo_Update, _DLogo_UpdateEvents_Event
     {
@@ -84,8 +66,8 @@ namespace Logo_UpdateLib
     
     [ComImport]
     [Guid("83283A55-F527-4D79-A537-FFB6FCEE4162")]
-    [TypeLibType(4096)]
-    [InterfaceType(2)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface _DLogo_Update
     {
         
@@ -103,8 +85,8 @@ namespace Logo_UpdateLib
     /// </summary>
     [ComImport]
     [Guid("B7D8DBEA-D0A3-4E3A-AD05-E22CCDF46E9D")]
-    [TypeLibType(4096)]
-    [InterfaceType(2)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface _DLogo_UpdateEvents
     {
     }
@@ -113,7 +95,7 @@ namespace Logo_UpdateLib
     /// The managed side of the control's events, provided by _DLogo_UpdateEvents_EventProvider.
     /// </summary>
     [ComEventInterface(typeof(_DLogo_UpdateEvents), typeof(_DLogo_UpdateEvents_EventProvider))]
-    [TypeLibType(16)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public interface _DLogo_UpdateEvents_Event
     {
