@@ -34,17 +34,15 @@ Public Class Logo
     End Sub
     Private Sub ini()
         Dim strArchivo, sSysDir As String
-        Dim lRet As Long
         '
         sSysDir = Space(MAX_PATH)
         ' The system directory call writes into a buffer of MAX_PATH null characters, and the
         ' trailing nulls are trimmed off.
         sSysDir = sSysDir.Replace(" ", Chr(0))
-        lRet = GetSystemDirectoryA(sSysDir, Len(sSysDir))
+        GetSystemDirectoryA(sSysDir, Len(sSysDir))
 
         strArchivo = sSysDir.Trim(Chr(0))
 
-        Dim tbuf As String
         Dim c As Integer
         Dim sLinea As String
         '
@@ -63,8 +61,7 @@ Public Class Logo
                 If sLinea.Substring(0, 6).ToUpper = "PUERTA" Then
                     c = sLinea.ToUpper.LastIndexOf("COM")
                     If c > -1 Then
-                        tbuf = sLinea.Substring(c).Trim
-                        AxLogo.PortName = tbuf
+                        AxLogo.PortName = sLinea.Substring(c).Trim
                     End If
                     Exit Do
                 End If
