@@ -7,4 +7,4 @@ if [ -z "$PRIRIRO_PRINTER" ]; then
     cp stubs/printer/state.txt "$PRIRIRO_PRINTER"
 fi
 export PRIRIRO_PRINTER PRIRIRO_SYSTEM_DIR="$PWD/stubs" MONO_IOMAP=all
-dotnet build -nologo -v q 001_Pririro/src && exec mono 001_Pririro/src/bin/Debug/net48/Pririro.exe
+dotnet build -nologo -v q Pririro/src && exec mono Pririro/src/bin/Debug/net48/Pririro.exe
